@@ -1,0 +1,3 @@
+Public Class donvibc
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class khaithac
+    Inherits Form
+End Class

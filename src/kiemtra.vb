@@ -1,0 +1,3 @@
+Public Class kiemtra
+    Inherits Form
+End Class

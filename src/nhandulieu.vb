@@ -1,0 +1,3 @@
+Public Class nhandulieu
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class saoluu
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class tracuu
+    Inherits Form
+End Class

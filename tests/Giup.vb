@@ -1,0 +1,77 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+' What every test shares: a copy of the shipped data files, and a UI thread of the test's own.
+Friend Module Giup
+    Friend ReadOnly Thongbao As New List(Of String)
+    Private ReadOnly cho As New List(Of Func(Of Boolean))
+
+    ' Copies chung.mdb and the report forms' folders to a new temporary folder and points the
+    ' program there, as batdau would for the given report form.
+    Sub Chuanbi(Optional bieu As String = "05", Optional sltruong As Integer = 8)
+        Dim goc = AppDomain.CurrentDomain.BaseDirectory
+        Dim tm = Path.Combine(Path.GetTempPath(), "b22-" & Guid.NewGuid().ToString("N"))
+        For Each tep In Directory.GetFiles(goc, "*.*", SearchOption.AllDirectories).Where(Function(t) t.EndsWith(".mdb") OrElse t.EndsWith(".rdlc"))
+            Dim dich = Path.Combine(tm, tep.Substring(goc.Length).TrimStart("/"c))
+            Directory.CreateDirectory(Path.GetDirectoryName(dich))
+            File.Copy(tep, dich)
+        Next
+        _thumuc = tm
+        _fchung = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & tm & "\chung.mdb"
+        _bieu = bieu
+        _sltruong = sltruong
+        _fdata = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & tm & "\b" & bieu & "\data.mdb"
+    End Sub
+
+    ' Runs a SQL statement on one of the copied files and returns its rows.
+    Function Doc(tep As String, sql As String) As DataTable
+        Dim bang As New DataTable
+        Using ketnoi As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Path.Combine(_thumuc, tep))
+            Using nap As New Mono.Data.Sqlite.SqliteDataAdapter(sql, ketnoi)
+                nap.Fill(bang)
+            End Using
+        End Using
+        Return bang
+    End Function
+
+    ' Runs viec on an STA thread of its own, with its own default form instances. A timer there
+    ' closes each message box (its text goes to Thongbao) and tries each step given to Khi until
+    ' the step returns True, so that modal dialogs can be answered.
+    Sub Chay(viec As Action)
+        Thongbao.Clear()
+        cho.Clear()
+        Dim loi As Exception = Nothing
+        Dim luong As New Threading.Thread(
+            Sub()
+                Dim dongho As New Timer With {.Interval = 50}
+                AddHandler dongho.Tick, AddressOf Tick
+                dongho.Start()
+                Try
+                    viec()
+                Catch ex As Exception
+                    loi = ex
+                End Try
+                dongho.Dispose()
+                For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+                    f.Dispose()
+                Next
+            End Sub)
+        luong.SetApartmentState(Threading.ApartmentState.STA)
+        luong.Start()
+        luong.Join()
+        If loi IsNot Nothing Then Throw New Exception("On the UI thread: " & loi.ToString())
+    End Sub
+
+    Sub Khi(buoc As Func(Of Boolean))
+        cho.Add(buoc)
+    End Sub
+
+    Private Sub Tick(sender As Object, e As EventArgs)
+        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+            If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
+                Thongbao.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                f.Close()
+            End If
+        Next
+        cho.RemoveAll(Function(b) b())
+    End Sub
+End Module
