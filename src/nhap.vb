@@ -119,9 +119,9 @@ Public Class nhap
         If (e.KeyData = Keys.Enter) Or (e.KeyData = Keys.Down) Or (e.KeyData = Keys.Up) Then
             e.SuppressKeyPress = True
             If (e.KeyData = Keys.Up) Then
-                SendKeys.Send("+{TAB}")
+                Me.SelectNextControl(Me.ActiveControl, False, True, True, True)
             Else
-                SendKeys.Send("{TAB}")
+                Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
             End If
         End If
     End Sub

@@ -3,7 +3,6 @@
 ' What every test shares: a copy of the shipped data files, and a UI thread of the test's own.
 Friend Module Giup
     Friend ReadOnly Thongbao As New List(Of String)
-    Private ReadOnly cho As New List(Of Func(Of Boolean))
 
     ' Copies chung.mdb and the report forms' folders to a new temporary folder and points the
     ' program there, as batdau would for the given report form.
@@ -34,11 +33,9 @@ Friend Module Giup
     End Function
 
     ' Runs viec on an STA thread of its own, with its own default form instances. A timer there
-    ' closes each message box (its text goes to Thongbao) and tries each step given to Khi until
-    ' the step returns True, so that modal dialogs can be answered.
+    ' closes each message box, and its text goes to Thongbao.
     Sub Chay(viec As Action)
         Thongbao.Clear()
-        cho.Clear()
         Dim loi As Exception = Nothing
         Dim luong As New Threading.Thread(
             Sub()
@@ -61,8 +58,15 @@ Friend Module Giup
         If loi IsNot Nothing Then Throw New Exception("On the UI thread: " & loi.ToString())
     End Sub
 
+    ' Tries buoc on a timer of its own until it returns True, so that a modal dialog, even one
+    ' opened by another step, can be answered.
     Sub Khi(buoc As Func(Of Boolean))
-        cho.Add(buoc)
+        Dim dongho As New Timer With {.Interval = 50}
+        AddHandler dongho.Tick, Sub()
+                                    dongho.Stop()
+                                    If buoc() Then dongho.Dispose() Else dongho.Start()
+                                End Sub
+        dongho.Start()
     End Sub
 
     Private Sub Tick(sender As Object, e As EventArgs)
@@ -72,6 +76,5 @@ Friend Module Giup
                 f.Close()
             End If
         Next
-        cho.RemoveAll(Function(b) b())
     End Sub
 End Module
