@@ -76,7 +76,7 @@ Public Class baocao
         tngaybc.Text = _xdiadanh + ", ngày " + Date.Now.ToString("dd/MM/yyyy")
         If Mid(_bang, 1, 2) = "hd" Then Me.Text = "Thống kê cấp huyện"
         If Mid(_bang, 1, 2) = "td" Then Me.Text = "Thống kê cấp tỉnh"
-        If Mid(_bang, 1, 2) = "ha" Then Me.Text = "Thống kê cấp tỉnh + huyện"
+        If Mid(_bang, 1, 2) = "vh" Then Me.Text = "Thống kê cấp tỉnh + huyện"
         ReportViewer1.Reset()
     End Sub
 End Class

@@ -3,6 +3,7 @@
 ' What every test shares: a copy of the shipped data files, and a UI thread of the test's own.
 Friend Module Giup
     Friend ReadOnly Thongbao As New List(Of String)
+    Private loi As Exception
 
     ' Copies chung.mdb and the report forms' folders to a new temporary folder and points the
     ' program there, as batdau would for the given report form.
@@ -36,7 +37,7 @@ Friend Module Giup
     ' closes each message box, and its text goes to Thongbao.
     Sub Chay(viec As Action)
         Thongbao.Clear()
-        Dim loi As Exception = Nothing
+        loi = Nothing
         Dim luong As New Threading.Thread(
             Sub()
                 Dim dongho As New Timer With {.Interval = 50}
@@ -45,7 +46,7 @@ Friend Module Giup
                 Try
                     viec()
                 Catch ex As Exception
-                    loi = ex
+                    If loi Is Nothing Then loi = ex
                 End Try
                 dongho.Dispose()
                 For Each f In Application.OpenForms.Cast(Of Form)().ToList()
@@ -59,12 +60,20 @@ Friend Module Giup
     End Sub
 
     ' Tries buoc on a timer of its own until it returns True, so that a modal dialog, even one
-    ' opened by another step, can be answered.
+    ' opened by another step, can be answered. A step that fails closes every form, so that the
+    ' test ends with its failure.
     Sub Khi(buoc As Func(Of Boolean))
         Dim dongho As New Timer With {.Interval = 50}
         AddHandler dongho.Tick, Sub()
                                     dongho.Stop()
-                                    If buoc() Then dongho.Dispose() Else dongho.Start()
+                                    Try
+                                        If buoc() Then dongho.Dispose() Else dongho.Start()
+                                    Catch ex As Exception
+                                        loi = ex
+                                        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+                                            f.Close()
+                                        Next
+                                    End Try
                                 End Sub
         dongho.Start()
     End Sub
