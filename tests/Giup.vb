@@ -6,7 +6,7 @@ Friend Module Giup
     Private loi As Exception
 
     ' Copies chung.mdb and the report forms' folders to a new temporary folder and points the
-    ' program there, as batdau would for the given report form.
+    ' program there, as at a new start after batdau chose the given report form.
     Sub Chuanbi(Optional bieu As String = "05", Optional sltruong As Integer = 8)
         Dim goc = AppDomain.CurrentDomain.BaseDirectory
         Dim tm = Path.Combine(Path.GetTempPath(), "b22-" & Guid.NewGuid().ToString("N"))
@@ -15,6 +15,7 @@ Friend Module Giup
             Directory.CreateDirectory(Path.GetDirectoryName(dich))
             File.Copy(tep, dich)
         Next
+        _bang = "vhaicap"
         _thumuc = tm
         _fchung = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & tm & "\chung.mdb"
         _bieu = bieu
