@@ -1,0 +1,100 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class saoluu
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.tthumuc = New System.Windows.Forms.TextBox()
+        Me.bchon = New System.Windows.Forms.Button()
+        Me.bsaoluu = New System.Windows.Forms.Button()
+        Me.bthoat = New System.Windows.Forms.Button()
+        Me.FolderBrowserDialog1 = New System.Windows.Forms.FolderBrowserDialog()
+        Me.SuspendLayout()
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(12, 18)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(60, 13)
+        Me.Label1.TabIndex = 0
+        Me.Label1.Text = "Thư mục"
+        '
+        'tthumuc
+        '
+        Me.tthumuc.Location = New System.Drawing.Point(100, 15)
+        Me.tthumuc.Name = "tthumuc"
+        Me.tthumuc.Size = New System.Drawing.Size(300, 20)
+        Me.tthumuc.TabIndex = 1
+        '
+        'bchon
+        '
+        Me.bchon.Location = New System.Drawing.Point(406, 13)
+        Me.bchon.Name = "bchon"
+        Me.bchon.Size = New System.Drawing.Size(30, 24)
+        Me.bchon.TabIndex = 2
+        Me.bchon.Text = "..."
+        Me.bchon.UseVisualStyleBackColor = True
+        '
+        'bsaoluu
+        '
+        Me.bsaoluu.Location = New System.Drawing.Point(100, 50)
+        Me.bsaoluu.Name = "bsaoluu"
+        Me.bsaoluu.Size = New System.Drawing.Size(75, 26)
+        Me.bsaoluu.TabIndex = 3
+        Me.bsaoluu.Text = "Sao lưu"
+        Me.bsaoluu.UseVisualStyleBackColor = True
+        '
+        'bthoat
+        '
+        Me.bthoat.Location = New System.Drawing.Point(325, 50)
+        Me.bthoat.Name = "bthoat"
+        Me.bthoat.Size = New System.Drawing.Size(75, 26)
+        Me.bthoat.TabIndex = 4
+        Me.bthoat.Text = "Thoát"
+        Me.bthoat.UseVisualStyleBackColor = True
+        '
+        'saoluu
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(450, 90)
+        Me.Controls.Add(Me.bthoat)
+        Me.Controls.Add(Me.bsaoluu)
+        Me.Controls.Add(Me.bchon)
+        Me.Controls.Add(Me.tthumuc)
+        Me.Controls.Add(Me.Label1)
+        Me.Name = "saoluu"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.Text = "Sao lưu dữ liệu"
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+    Friend WithEvents Label1 As Label
+    Friend WithEvents tthumuc As TextBox
+    Friend WithEvents bchon As Button
+    Friend WithEvents bsaoluu As Button
+    Friend WithEvents bthoat As Button
+    Friend WithEvents FolderBrowserDialog1 As FolderBrowserDialog
+End Class
