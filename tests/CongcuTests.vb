@@ -1,15 +1,12 @@
 Public Class CongcuTests
     ' Opens nhandulieu from its menu item and receives the given file.
     Private Sub Nhan(tep As String)
-        Dim f = Global.b22.My.MyProject.Forms
-        Khi(Function()
-                If Not f.nhandulieu.Visible Then Return False
-                f.nhandulieu.ttep.Text = tep
-                f.nhandulieu.bnhan.PerformClick()
-                f.nhandulieu.bthoat.PerformClick()
-                Return True
-            End Function)
-        f.Chinh.NhậnDữLiệuToolStripMenuItem.PerformClick()
+        Mo(Of Global.b22.nhandulieu)(Function(c) c.NhậnDữLiệuToolStripMenuItem,
+                                     Sub(n)
+                                         n.ttep.Text = tep
+                                         n.bnhan.PerformClick()
+                                         n.bthoat.PerformClick()
+                                     End Sub)
     End Sub
 
     <Fact>
@@ -20,15 +17,12 @@ Public Class CongcuTests
         Directory.CreateDirectory(thumuc)
         Dim banSao = Path.Combine(thumuc, "b05_" & Date.Now.ToString("yyyyMMdd") & ".mdb")
         Chay(Sub()
-                 Dim f = Global.b22.My.MyProject.Forms
-                 Khi(Function()
-                         If Not f.saoluu.Visible Then Return False
-                         f.saoluu.tthumuc.Text = thumuc
-                         f.saoluu.bsaoluu.PerformClick()
-                         f.saoluu.bthoat.PerformClick()
-                         Return True
-                     End Function)
-                 f.Chinh.SaoLưuDữLiệuToolStripMenuItem.PerformClick()
+                 Mo(Of Global.b22.saoluu)(Function(c) c.SaoLưuDữLiệuToolStripMenuItem,
+                                          Sub(s)
+                                              s.tthumuc.Text = thumuc
+                                              s.bsaoluu.PerformClick()
+                                              s.bthoat.PerformClick()
+                                          End Sub)
                  Assert.True(File.Exists(banSao))
                  Nhan(banSao)
              End Sub)

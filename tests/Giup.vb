@@ -79,6 +79,18 @@ Friend Module Giup
         dongho.Start()
     End Sub
 
+    ' Clicks the main window's menu item, as a user does, and runs buoc on the dialog it opens,
+    ' which buoc also closes.
+    Sub Mo(Of T As Form)(item As Func(Of Global.b22.Chinh, ToolStripMenuItem), buoc As Action(Of T))
+        Khi(Function()
+                Dim hop = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
+                If hop Is Nothing Then Return False
+                buoc(hop)
+                Return True
+            End Function)
+        item(Global.b22.My.MyProject.Forms.Chinh).PerformClick()
+    End Sub
+
     Private Sub Tick(sender As Object, e As EventArgs)
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
             If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then

@@ -2,16 +2,10 @@ Public Class KiemtraTests
     ' Opens kiemtra from the given menu item and returns the lines it lists.
     Private Function Ketqua(item As Func(Of Global.b22.Chinh, ToolStripMenuItem)) As List(Of String)
         Dim dong As New List(Of String)
-        Chay(Sub()
-                 Dim f = Global.b22.My.MyProject.Forms
-                 Khi(Function()
-                         If Not f.kiemtra.Visible Then Return False
-                         dong.AddRange(f.kiemtra.lketqua.Items.Cast(Of String)())
-                         f.kiemtra.bthoat.PerformClick()
-                         Return True
-                     End Function)
-                 item(f.Chinh).PerformClick()
-             End Sub)
+        Chay(Sub() Mo(Of Global.b22.kiemtra)(item, Sub(k)
+                                                      dong.AddRange(k.lketqua.Items.Cast(Of String)())
+                                                      k.bthoat.PerformClick()
+                                                  End Sub))
         Return dong
     End Function
 
