@@ -99,4 +99,22 @@ Public Class NhapTests
         Assert.Equal({"H01", "4", "0"}, rows(0).ItemArray.Select(Function(x) x.ToString()))
         Assert.Equal({"H02", "2", "8"}, rows(1).ItemArray.Select(Function(x) x.ToString()))
     End Sub
+    <Fact>
+    Sub Browsing_stops_at_the_ends_delete_removes_the_record_and_exit_saves_a_new_one()
+        Chuanbi()
+        Doc("b05/data.mdb", "insert into hdata(dv,d1) values('H01',1),('H02',2)")
+        Nhap(Function(c) c.CậpNhậtDữLiệuToolStripMenuItem1,
+             Sub(n)
+                 n.Previous.PerformClick()
+                 n.Last.PerformClick()
+                 n.Forward.PerformClick()
+                 Assert.Equal({"Bản ghi đầu!", "Bản ghi cuối!"}, Thongbao)
+                 Assert.Equal("H02", n.dv.Text)
+                 n.Bxoa.PerformClick()
+                 Assert.Equal("H01", n.dv.Text)
+                 n.Bthem.PerformClick()
+                 n.dv.Text = "H03"
+             End Sub)
+        Assert.Equal({"H01 1", "H03 0"}, Doc("b05/data.mdb", "select dv, d1 from hdata order by id").Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray)))
+    End Sub
 End Class
