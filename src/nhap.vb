@@ -308,6 +308,7 @@ Public Class nhap
         Next
         ShowData(CurrentRow)
         thung.Visible = False
+        dluoi.DataSource = Nothing
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
@@ -359,10 +360,12 @@ Public Class nhap
         Catch ex As Exception
             MsgBox("Dữ liệu chưa hợp lệ!")
         End Try
+        dluoi.DataSource = Nothing
         ds.Clear()
         ' Me.msql is the form's select query, which the local msql hides inside this method.
         da = New OleDb.OleDbDataAdapter(Me.msql, con)
         da.Fill(ds, _bang)
+        dluoi.DataSource = ds.Tables(_bang)
         con.Close()
         cmd.Dispose()
         MsgBox("Một bản ghi đã được cập nhật!")
@@ -385,9 +388,11 @@ Public Class nhap
             Catch ex As Exception
                 MsgBox("Dữ liệu chưa hợp lệ!")
             End Try
+            dluoi.DataSource = Nothing
             ds.Clear()
             da = New OleDb.OleDbDataAdapter(Me.msql, con)
             da.Fill(ds, _bang)
+            dluoi.DataSource = ds.Tables(_bang)
             da.Dispose()
             con.Close()
             cmd.Dispose()

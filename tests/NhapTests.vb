@@ -93,6 +93,15 @@ Public Class NhapTests
                  n.dluoi.Rows(0).Cells(2).Value = 4
                  n.dluoi.CurrentCell = n.dluoi.Rows(0).Cells(0)
                  n.Button2.PerformClick()
+                 Dim luoi = Function() n.dluoi.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(0).Value & " " & r.Cells(1).Value & " " & r.Cells(2).Value)
+                 Assert.Equal({"H01 0 4", "H02 1 2"}, luoi())
+                 n.dluoi.CurrentCell = n.dluoi.Rows(1).Cells(0)
+                 n.bthungt.PerformClick()
+                 Assert.Equal("H02", n.dv.Text)
+                 n.TextBox1.Text = "6"
+                 n.Bghi.PerformClick()
+                 n.Bshowdata.PerformClick()
+                 Assert.Equal({"H01 0 4", "H02 6 2"}, luoi())
              End Sub)
         Dim rows = Doc("b05/data.mdb", "select dv, d2, d8 from hdata order by id").Rows
         Assert.Equal(2, rows.Count)
