@@ -26,4 +26,20 @@ Public Class BatdauTests
                  Assert.Equal("Quý IV/2019", f.Chinh.Lky.Text)
              End Sub)
     End Sub
+
+    <Fact>
+    Sub Exit_closes_every_window()
+        Chuanbi()
+        Chay(Sub()
+                 Dim f = Global.b22.My.MyProject.Forms
+                 Khi(Function()
+                         If Not f.batdau.Visible Then Return False
+                         f.batdau.bdongy.PerformClick()
+                         Return True
+                     End Function)
+                 f.Chinh.Show()
+                 f.Chinh.ThoátToolStripMenuItem.PerformClick()
+                 Assert.Empty(Application.OpenForms)
+             End Sub)
+    End Sub
 End Class
