@@ -161,25 +161,29 @@ Public Class nhap
            
             sq1 &= ")"
             con.Open()
-            cmd = New OleDb.OleDbCommand(sq1, con)
-            ' OleDb parameters bind by position, not name. They must be added as dv, d1..dN, and
-            ' for an update the id last.
-            cmd.Parameters.AddWithValue("?", dv.Text)
-            For i = 1 To _sltruong
-                cmd.Parameters.AddWithValue("?", Me.Controls("textbox" & i.ToString).Text)
-            Next
-            cmd.ExecuteNonQuery()
-            cmd.Dispose()
-            ds.Dispose()
-            da.Dispose()
-            ds.Clear()
-            ' The dataset is refilled from the database, so later navigation sees the saved row
-            ' and its new id.
-            da = New OleDb.OleDbDataAdapter(msql, con)
-            da.Fill(ds, _bang)
-            da.Dispose()
-            con.Close()
-        ShowData(ds.Tables(_bang).Rows.Count - 1)
+            Try
+                cmd = New OleDb.OleDbCommand(sq1, con)
+                ' OleDb parameters bind by position, not name. They must be added as dv, d1..dN, and
+                ' for an update the id last.
+                cmd.Parameters.AddWithValue("?", dv.Text)
+                For i = 1 To _sltruong
+                    cmd.Parameters.AddWithValue("?", Me.Controls("textbox" & i.ToString).Text)
+                Next
+                cmd.ExecuteNonQuery()
+                cmd.Dispose()
+                ds.Dispose()
+                da.Dispose()
+                ds.Clear()
+                ' The dataset is refilled from the database, so later navigation sees the saved row
+                ' and its new id.
+                da = New OleDb.OleDbDataAdapter(msql, con)
+                da.Fill(ds, _bang)
+                da.Dispose()
+            Finally
+                con.Close()
+            End Try
+            CurrentRow = ds.Tables(_bang).Rows.Count - 1
+            ShowData(CurrentRow)
     Else ' thực hiện update
             sq1 = "update " & _bang & " set dv=?"
             For i = 1 To _sltruong
@@ -188,21 +192,24 @@ Public Class nhap
             Next
             sq1 &= " where id=?"
             con.Open()
-            cmd = New OleDb.OleDbCommand(sq1, con)
-            cmd.Parameters.AddWithValue("?", dv.Text)
-            For i = 1 To _sltruong
-                cmd.Parameters.AddWithValue("?", Me.Controls("textbox" & i.ToString).Text)
-            Next
-            cmd.Parameters.AddWithValue("?", tid.Text)
-            cmd.ExecuteNonQuery()
-            cmd.Dispose()
-            ds.Dispose()
-            da.Dispose()
-            ds.Clear()
-            da = New OleDb.OleDbDataAdapter(msql, con)
-            da.Fill(ds, _bang)
-            da.Dispose()
-            con.Close()
+            Try
+                cmd = New OleDb.OleDbCommand(sq1, con)
+                cmd.Parameters.AddWithValue("?", dv.Text)
+                For i = 1 To _sltruong
+                    cmd.Parameters.AddWithValue("?", Me.Controls("textbox" & i.ToString).Text)
+                Next
+                cmd.Parameters.AddWithValue("?", tid.Text)
+                cmd.ExecuteNonQuery()
+                cmd.Dispose()
+                ds.Dispose()
+                da.Dispose()
+                ds.Clear()
+                da = New OleDb.OleDbDataAdapter(msql, con)
+                da.Fill(ds, _bang)
+                da.Dispose()
+            Finally
+                con.Close()
+            End Try
             ShowData(CurrentRow)
     End If
     End Sub
@@ -290,7 +297,8 @@ Public Class nhap
             da.Fill(ds, _bang)
             da.Dispose()
             con.Close()
-            ShowData(0)
+            CurrentRow = 0
+            ShowData(CurrentRow)
 
         End If
 

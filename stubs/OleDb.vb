@@ -16,6 +16,8 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         Public Sub Open()
+            ' As with the real provider, a connection that was left open cannot be opened again.
+            If Sqlite IsNot Nothing AndAlso Sqlite.State = ConnectionState.Open Then Throw New InvalidOperationException("The connection is already open.")
             Dim chuoi As New Common.DbConnectionStringBuilder With {.ConnectionString = ConnectionString}
             Dim tep As String = chuoi("Data Source").ToString().Replace("\", "/")
             Sqlite = New Global.Mono.Data.Sqlite.SqliteConnection("Data Source=" & tep & ";FailIfMissing=True")

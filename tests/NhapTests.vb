@@ -16,12 +16,18 @@ Public Class NhapTests
                  n.dv.Text = "T01"
                  n.TextBox1.Text = "5"
                  n.TextBox8.Text = "7"
+                 ' A refused insert closes the connection again, so the next Ghi saves.
+                 Doc("b05/data.mdb", "create trigger chan before insert on tdata begin select raise(abort, 'chặn'); end")
+                 Assert.ThrowsAny(Of Exception)(Sub() n.Bghi.PerformClick())
+                 Doc("b05/data.mdb", "drop trigger chan")
                  n.Bghi.PerformClick()
                  n.Bthem.PerformClick()
                  n.dv.Text = "T02"
                  n.TextBox1.Text = "3"
                  n.Bghi.PerformClick()
                  Assert.Equal("0", n.TextBox2.Text)
+                 n.Bghi.PerformClick()
+                 Assert.Equal("T02", n.dv.Text)
                  n.First.PerformClick()
                  Assert.Equal("T01", n.dv.Text)
                  Assert.Equal("Văn phòng tỉnh", n.Ltendv.Text)
@@ -121,6 +127,8 @@ Public Class NhapTests
                  Assert.Equal("H02", n.dv.Text)
                  n.Bxoa.PerformClick()
                  Assert.Equal("H01", n.dv.Text)
+                 n.Forward.PerformClick()
+                 Assert.Equal("Bản ghi cuối!", Thongbao.Last())
                  n.Bthem.PerformClick()
                  n.dv.Text = "H03"
              End Sub)
