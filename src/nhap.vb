@@ -241,7 +241,7 @@ Public Class nhap
             so_ban_ghi = ds.Tables(_bang).Rows.Count
             For i = 0 To so_ban_ghi - 1
                     sosanh_truong = RTrim(ds.Tables(_bang).Rows(i).Item("dv").ToString)
-                    If sosanh_truong = dv.Text Then MsgBox("Đơn vị này đã nhập rồi!")
+                    If sosanh_truong = dv.Text And ds.Tables(_bang).Rows(i).Item("id").ToString <> tid.Text Then MsgBox("Đơn vị này đã nhập rồi!")
             Next
         End If
     End Sub
@@ -365,6 +365,7 @@ Public Class nhap
             cmd.CommandText = msql
             cmd.Connection = con
             cmd.ExecuteNonQuery()
+            MsgBox("Một bản ghi đã được cập nhật!")
         Catch ex As Exception
             MsgBox("Dữ liệu chưa hợp lệ!")
         End Try
@@ -376,7 +377,6 @@ Public Class nhap
         dluoi.DataSource = ds.Tables(_bang)
         con.Close()
         cmd.Dispose()
-        MsgBox("Một bản ghi đã được cập nhật!")
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
@@ -393,6 +393,7 @@ Public Class nhap
                 cmd = New OleDb.OleDbCommand(msql, con)
                 cmd.Parameters.AddWithValue("?", p)
                 cmd.ExecuteNonQuery()
+                MsgBox("Một bản ghi đã xóa!")
             Catch ex As Exception
                 MsgBox("Dữ liệu chưa hợp lệ!")
             End Try
@@ -404,7 +405,6 @@ Public Class nhap
             da.Dispose()
             con.Close()
             cmd.Dispose()
-            MsgBox("Một bản ghi đã xóa!")
         End If
     End Sub
 
