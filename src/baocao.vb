@@ -10,10 +10,10 @@ Public Class baocao
         cn.Open()
         Dim da As OleDbDataAdapter
         Dim dt As New System.Data.DataTable
+        ' Each report reads its own table, named "nen" plus _bieu; for example, _bieu "05" reads
+        ' table nen05.
+        da = New OleDbDataAdapter("select * from nen" + _bieu, cn)
         Try
-            ' Each report reads its own table, named "nen" plus _bieu; for example, _bieu "05" reads
-            ' table nen05.
-            da = New OleDbDataAdapter("select * from nen" + _bieu, cn)
             da.Fill(dt)
             ' Reset clears the definition and parameters from an earlier click before the new report
             ' is loaded.
