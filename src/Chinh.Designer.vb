@@ -28,7 +28,7 @@ Partial Class Chinh
         Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripSeparator()
         Me.KiểmTraDữLiệuToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TổngHợpBáoCáoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.CấpTỉnhToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CấpHuyệnToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CậpNhậtDữLiệuToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.KiểmTraDữLiệuToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.TổngHợpBáoCáoToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
@@ -37,7 +37,7 @@ Partial Class Chinh
         Me.KhaiThácDữLiệuToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
         Me.InDanhSáchĐơnVịCóBáoCáoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.HệThốngToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CôngCụToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.NhậnDữLiệuToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator()
         Me.SaoLưuDữLiệuToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -51,7 +51,7 @@ Partial Class Chinh
         'MenuStrip1
         '
         Me.MenuStrip1.ImageScalingSize = New System.Drawing.Size(24, 24)
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CấpTỉnhToolStripMenuItem, Me.CấpTỉnhToolStripMenuItem1, Me.TổngHợpHaiCấpToolStripMenuItem, Me.HệThốngToolStripMenuItem, Me.ThoátToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CấpTỉnhToolStripMenuItem, Me.CấpHuyệnToolStripMenuItem, Me.TổngHợpHaiCấpToolStripMenuItem, Me.CôngCụToolStripMenuItem, Me.ThoátToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(966, 33)
@@ -88,12 +88,12 @@ Partial Class Chinh
         Me.TổngHợpBáoCáoToolStripMenuItem.Size = New System.Drawing.Size(243, 30)
         Me.TổngHợpBáoCáoToolStripMenuItem.Text = "Tổng hợp báo cáo"
         '
-        'CấpTỉnhToolStripMenuItem1
+        'CấpHuyệnToolStripMenuItem
         '
-        Me.CấpTỉnhToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CậpNhậtDữLiệuToolStripMenuItem1, Me.KiểmTraDữLiệuToolStripMenuItem1, Me.TổngHợpBáoCáoToolStripMenuItem1})
-        Me.CấpTỉnhToolStripMenuItem1.Name = "CấpTỉnhToolStripMenuItem1"
-        Me.CấpTỉnhToolStripMenuItem1.Size = New System.Drawing.Size(108, 29)
-        Me.CấpTỉnhToolStripMenuItem1.Text = "Cấp huyện"
+        Me.CấpHuyệnToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CậpNhậtDữLiệuToolStripMenuItem1, Me.KiểmTraDữLiệuToolStripMenuItem1, Me.TổngHợpBáoCáoToolStripMenuItem1})
+        Me.CấpHuyệnToolStripMenuItem.Name = "CấpHuyệnToolStripMenuItem"
+        Me.CấpHuyệnToolStripMenuItem.Size = New System.Drawing.Size(108, 29)
+        Me.CấpHuyệnToolStripMenuItem.Text = "Cấp huyện"
         '
         'CậpNhậtDữLiệuToolStripMenuItem1
         '
@@ -143,12 +143,12 @@ Partial Class Chinh
         Me.InDanhSáchĐơnVịCóBáoCáoToolStripMenuItem.Size = New System.Drawing.Size(344, 30)
         Me.InDanhSáchĐơnVịCóBáoCáoToolStripMenuItem.Text = "In danh sách đơn vị có báo cáo"
         '
-        'HệThốngToolStripMenuItem
+        'CôngCụToolStripMenuItem
         '
-        Me.HệThốngToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NhậnDữLiệuToolStripMenuItem, Me.ToolStripSeparator2, Me.SaoLưuDữLiệuToolStripMenuItem})
-        Me.HệThốngToolStripMenuItem.Name = "HệThốngToolStripMenuItem"
-        Me.HệThốngToolStripMenuItem.Size = New System.Drawing.Size(90, 29)
-        Me.HệThốngToolStripMenuItem.Text = "Công cụ"
+        Me.CôngCụToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NhậnDữLiệuToolStripMenuItem, Me.ToolStripSeparator2, Me.SaoLưuDữLiệuToolStripMenuItem})
+        Me.CôngCụToolStripMenuItem.Name = "CôngCụToolStripMenuItem"
+        Me.CôngCụToolStripMenuItem.Size = New System.Drawing.Size(90, 29)
+        Me.CôngCụToolStripMenuItem.Text = "Công cụ"
         '
         'NhậnDữLiệuToolStripMenuItem
         '
@@ -238,12 +238,12 @@ Partial Class Chinh
     Friend WithEvents CậpNhậtDữLiệuToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents KiểmTraDữLiệuToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TổngHợpBáoCáoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents CấpTỉnhToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CấpHuyệnToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CậpNhậtDữLiệuToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents KiểmTraDữLiệuToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TổngHợpBáoCáoToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TổngHợpHaiCấpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents HệThốngToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CôngCụToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ThoátToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents tieudebieu As System.Windows.Forms.Label
