@@ -127,9 +127,9 @@ Public Class nhap
     End Sub
 
     Private Sub txt_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        ' Backspace (8) is let through. Any other non-digit is dropped, so no sign or decimal
+        ' Backspace is let through. Any other non-digit is dropped, so no sign or decimal
         ' point can be typed.
-        If AscW(e.KeyChar) = 8 Then
+        If e.KeyChar = ControlChars.Back Then
         ElseIf Char.IsNumber(e.KeyChar) = False Then
             e.Handled = True
         End If
