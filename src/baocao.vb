@@ -29,7 +29,6 @@ Public Class baocao
             ' _bieu "05" give C:\bc\b05\bcchuan.rdlc.
             ReportViewer1.LocalReport.ReportPath = _thumuc + "\b" + _bieu + "\bcchuan.rdlc"
             Param_List = New List(Of ReportParameter)()
-            RPRT_Param_Collect = Nothing
             RPRT_Param_Collect = New Microsoft.Reporting.WinForms.ReportParameter("tieude", _tenbieu)
             Param_List.Add(RPRT_Param_Collect)
             RPRT_Param_Collect = New Microsoft.Reporting.WinForms.ReportParameter("coquan", _xcoquan + " " + _xtendonvi)

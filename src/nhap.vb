@@ -307,10 +307,10 @@ Public Class nhap
     Private Sub bthungt_Click_1(sender As Object, e As EventArgs) Handles bthungt.Click
         Dim dgvr As DataGridViewRow = dluoi.Rows(dluoi.CurrentRow.Index)
 
-        Dim i As Integer = _sltruong + 1
+        Dim i As Integer
         ' The id is read from the cell after the last data field. That row is then found again in
         ' the dataset so the form shows the same record.
-        Dim id As String = dgvr.Cells(i).Value.ToString
+        Dim id As String = dgvr.Cells(_sltruong + 1).Value.ToString
         For i = 0 To ds.Tables(_bang).Rows.Count - 1
             If ds.Tables(_bang).Rows(i).Item("id").ToString = id Then CurrentRow = i
         Next
