@@ -305,12 +305,16 @@ Public Class nhap
     End Sub
 
     Private Sub bthungt_Click_1(sender As Object, e As EventArgs) Handles bthungt.Click
-        Dim dgvr As DataGridViewRow = dluoi.Rows(dluoi.CurrentRow.Index)
+        ' Under Mono the list has no current row when only its empty new row is left; that row
+        ' is taken then.
+        Dim dgvr As DataGridViewRow = If(dluoi.CurrentRow, dluoi.Rows(dluoi.NewRowIndex))
 
         Dim i As Integer
         ' The id is read from the cell after the last data field. That row is then found again in
-        ' the dataset so the form shows the same record.
-        Dim id As String = dgvr.Cells(_sltruong + 1).Value.ToString
+        ' the dataset so the form shows the same record; the empty new row has no id, and the form
+        ' then shows the first record.
+        Dim id As String = Convert.ToString(dgvr.Cells(_sltruong + 1).Value)
+        CurrentRow = 0
         For i = 0 To ds.Tables(_bang).Rows.Count - 1
             If ds.Tables(_bang).Rows(i).Item("id").ToString = id Then CurrentRow = i
         Next
@@ -322,7 +326,10 @@ Public Class nhap
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Dim da As New OleDb.OleDbDataAdapter
         Dim cmd As New OleDb.OleDbCommand
-        Dim dgvr As DataGridViewRow = dluoi.Rows(dluoi.CurrentRow.Index)
+        Dim dgvr As DataGridViewRow = If(dluoi.CurrentRow, dluoi.Rows(dluoi.NewRowIndex))
+        ' A row with nothing typed holds nothing to write: the empty new row, or under Mono the
+        ' blank row that the list adds when its new row is left.
+        If dgvr.Cells.Cast(Of DataGridViewCell).All(Function(o) Convert.ToString(o.Value) = "") Then Exit Sub
         ' This replaces the form-level connection with a new one on the same connection string.
         con = New OleDb.OleDbConnection(_fdata)
         con.Open()
@@ -380,8 +387,8 @@ Public Class nhap
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        Dim dgvr As DataGridViewRow = dluoi.Rows(dluoi.CurrentRow.Index)
-        Dim p As String = dgvr.Cells(_sltruong + 1).Value.ToString
+        Dim dgvr As DataGridViewRow = If(dluoi.CurrentRow, dluoi.Rows(dluoi.NewRowIndex))
+        Dim p As String = Convert.ToString(dgvr.Cells(_sltruong + 1).Value)
         Dim msql As String
         If Not p = Nothing Then
             Dim da As New OleDb.OleDbDataAdapter

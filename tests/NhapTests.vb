@@ -109,6 +109,17 @@ Public Class NhapTests
                  n.Bshowdata.PerformClick()
                  Assert.Equal({"H01 0 4", "H02 6 2"}, luoi())
              End Sub)
+        Nhap(Function(c) c.CậpNhậtDữLiệuToolStripMenuItem1,
+             Sub(n)
+                 ' A filter that leaves only the empty new row: Quay lại still shows a saved unit.
+                 n.Bshowdata.PerformClick()
+                 n.ldv.Focus()
+                 n.ldv.Text = "X99"
+                 n.Button1.PerformClick()
+                 n.bthungt.PerformClick()
+                 Assert.False(n.thung.Visible)
+                 Assert.Equal("H01", n.dv.Text)
+             End Sub)
         Dim rows = Doc("b05/data.mdb", "select dv, d2, d8 from hdata order by id").Rows
         Assert.Equal(2, rows.Count)
         Assert.Equal({"H01", "4", "0"}, rows(0).ItemArray.Select(Function(x) x.ToString()))
